@@ -1,0 +1,85 @@
+Imports System.Reflection
+
+' Each test opens Form1 as the program does (New, then Show) and works it through its own controls.
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly form As New Form1
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each about In Application.OpenForms.OfType(Of Form2)().ToList()
+            about.Close()
+        Next
+        form.Close()
+    End Sub
+
+    ' A Button or ToolStripItem of Form1 by its designer name.
+    Private Function Item(name As String) As Object
+        Return GetType(Form1).GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form)
+    End Function
+
+    Private Function RedButtons() As String()
+        Return form.GroupBox1.Controls.OfType(Of Button)().Concat(form.GroupBox2.Controls.OfType(Of Button)()).
+            Where(Function(b) b.ForeColor = Color.Red).Select(Function(b) b.Name).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub StartsWithItsResources()
+        Assert.True(form.Visible)
+        Assert.NotNull(form.Icon)
+        Assert.NotNull(form.ToolStripButton1.Image)
+        Assert.Empty(RedButtons())
+    End Sub
+
+    <Fact>
+    Public Sub MaterialCategoryReplacesBothTabs()
+        form.Button1.PerformClick()
+        form.Button3.PerformClick()
+        Assert.StartsWith("38 網革護腕" & vbTab & "草 皮", form.TextBox1.Text)
+        Assert.StartsWith("38 網革護腕" & vbTab & "SPD+19", form.TextBox2.Text)
+        Assert.DoesNotContain("賢者法帽", form.TextBox1.Text)
+        Assert.DoesNotContain("賢者法帽", form.TextBox2.Text)
+        Assert.Equal({"Button3"}, RedButtons())
+        Assert.True(form.TabControl1.Visible)
+        Assert.False(form.TextBox3.Visible)
+    End Sub
+
+    <Theory>
+    <InlineData("Button27", "【 鐵系 】")>
+    <InlineData("Button29", "水衣服 - 皮")>
+    <InlineData("Button33", "【 物品掉落 】")>
+    <InlineData("ToolStripButton1", "～～～～～～☆【ATK】☆～～～～～～")>
+    <InlineData("ToolStripMenuItem5", "2019-04-25 更新 Ver2.6.5")>
+    Public Sub PageShowsInTextBox3(name As String, firstLine As String)
+        form.Button1.PerformClick()
+        Item(name).PerformClick()
+        Assert.StartsWith(firstLine, form.TextBox3.Lines(0))
+        Assert.True(form.TextBox3.Visible)
+        Assert.False(form.TabControl1.Visible)
+        Dim once = form.TextBox3.Text
+        Item(name).PerformClick()
+        Assert.Equal(once, form.TextBox3.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AboutOpensOneForm2()
+        form.ToolStripMenuItem6.PerformClick()
+        form.ToolStripMenuItem6.PerformClick()
+        Dim about = Assert.Single(Application.OpenForms.OfType(Of Form2)())
+        Assert.True(about.Visible)
+        Assert.Equal("關於程式", about.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FontSizeButtonSetsTen()
+        form.ToolStripSplitButton1.PerformButtonClick()
+        Assert.Equal("10", form.Label2.Text)
+        For Each box In {form.TextBox1, form.TextBox2, form.TextBox3}
+            Assert.Equal(10.0F, box.Font.Size)
+        Next
+    End Sub
+End Class
