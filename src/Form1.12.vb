@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Shows the XII 宮, 卄 關, 摸彩商人 and 禮物福袋 sources. It clears every category highlight, marks this
     ''' button red, resets the extra view and rebuilds TextBox3 from scratch.
     ''' </summary>
-    Private Sub Button26_Click(sender As Object, e As EventArgs)
+    Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
         ' Every category handler repeats this full reset list of all 33 buttons. A button added to
         ' the form must be added to each list, or it stays red after another category is picked.
         Button1.ForeColor = Color.Black
@@ -88,7 +88,7 @@ Partial Public Class Form1
     ''' Shows one group of items with their levels and materials. It then lists which pairs of those
     ''' items combine into which leveled results.
     ''' </summary>
-    Private Sub Button22_Click(sender As Object, e As EventArgs)
+    Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
         Button1.ForeColor = Color.Black
         Button3.ForeColor = Color.Black
         Button2.ForeColor = Color.Black
@@ -174,7 +174,7 @@ Partial Public Class Form1
     ''' Shows a single list of 鈦 and hide-based rings. It uses a denser format from the other
     ''' categories: one line per item, no blank lines, and the bare material after a tab.
     ''' </summary>
-    Private Sub Button30_Click(sender As Object, e As EventArgs)
+    Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
         Button1.ForeColor = Color.Black
         Button3.ForeColor = Color.Black
         Button2.ForeColor = Color.Black
@@ -235,7 +235,7 @@ Partial Public Class Form1
         TextBox3.Text = TextBox3.Text & "60 鋼猛臂環　	鈦"
     End Sub
 
-    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
 
     End Sub
 

@@ -396,7 +396,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub 更新の新裝備ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 更新の新裝備ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 更新の新裝備ToolStripMenuItem.Click
         Button1.ForeColor = Color.Black
         Button3.ForeColor = Color.Black
         Button2.ForeColor = Color.Black

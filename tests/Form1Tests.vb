@@ -54,6 +54,10 @@ Public Class Form1Tests
     <InlineData("Button33", "【 物品掉落 】")>
     <InlineData("ToolStripButton1", "～～～～～～☆【ATK】☆～～～～～～")>
     <InlineData("ToolStripMenuItem5", "2019-04-25 更新 Ver2.6.5")>
+    <InlineData("Button22", "50 海翼頭盔")>
+    <InlineData("Button26", "《 XII 宮（十二宮）》")>
+    <InlineData("Button30", "46 輕盈靈獸皮環")>
+    <InlineData("更新の新裝備ToolStripMenuItem", "※ 僅顯示近期前三次更新之裝備 ※")>
     Public Sub PageShowsInTextBox3(name As String, firstLine As String)
         form.Button1.PerformClick()
         Item(name).PerformClick()
@@ -63,6 +67,14 @@ Public Class Form1Tests
         Dim once = form.TextBox3.Text
         Item(name).PerformClick()
         Assert.Equal(once, form.TextBox3.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OtherButtonTurnsRedUntilACategoryIsChosen()
+        form.Button22.PerformClick()
+        Assert.Equal({"Button22"}, RedButtons())
+        form.Button1.PerformClick()
+        Assert.Equal({"Button1"}, RedButtons())
     End Sub
 
     <Fact>
