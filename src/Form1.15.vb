@@ -494,7 +494,7 @@ Partial Public Class Form1
     ''' Each size handler sets Label2, the three fonts and the menu visibility together. Keep the
     ''' number in Label2 equal to the point size passed to New Font.
     ''' </summary>
-    Private Sub ToolStripMenuItem7_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem7_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem7.Click
         Me.Label2.Text = 12
         ' The 12-point item hides itself while 12 is current and leaves the other two selectable.
         Me.ToolStripMenuItem7.Visible = False
@@ -508,7 +508,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem9.Click
         Me.Label2.Text = 14
         Me.ToolStripMenuItem7.Visible = True
         ' Mirrors the 12-point handler: only the 14-point item is hidden while 14 is current.

@@ -13,7 +13,7 @@ Partial Public Class Form1
 
 #Region "Links"
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         ' Asc(Chr(16)) evaluates to the Integer 16, which is converted to the text "16" and
         ' matches the point size set below.
         Label2.Text = Asc(Chr(16))

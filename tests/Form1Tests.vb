@@ -86,12 +86,29 @@ Public Class Form1Tests
         Assert.Equal("關於程式", about.Text)
     End Sub
 
+    Private Sub AssertSize(size As Integer)
+        Assert.Equal(size.ToString(), form.Label2.Text)
+        For Each box In {form.TextBox1, form.TextBox2, form.TextBox3}
+            Assert.Equal(CSng(size), box.Font.Size)
+        Next
+    End Sub
+
     <Fact>
     Public Sub FontSizeButtonSetsTen()
         form.ToolStripSplitButton1.PerformButtonClick()
-        Assert.Equal("10", form.Label2.Text)
-        For Each box In {form.TextBox1, form.TextBox2, form.TextBox3}
-            Assert.Equal(10.0F, box.Font.Size)
-        Next
+        AssertSize(10)
+    End Sub
+
+    <Theory>
+    <InlineData("ToolStripMenuItem7", 12)>
+    <InlineData("ToolStripMenuItem3", 16)>
+    Public Sub FontSizeItemSetsItsSizeUntilTheButtonResets(name As String, size As Integer)
+        Item(name).PerformClick()
+        AssertSize(size)
+        Dim sizes = {form.ToolStripMenuItem7, form.ToolStripMenuItem9, form.ToolStripMenuItem3}
+        Assert.Equal(sizes.Select(Function(i) i.Name <> name), sizes.Select(Function(i) i.Available))
+        form.ToolStripSplitButton1.PerformButtonClick()
+        AssertSize(10)
+        Assert.All(sizes, Sub(i) Assert.True(i.Available))
     End Sub
 End Class
