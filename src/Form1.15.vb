@@ -52,7 +52,7 @@ Partial Public Class Form1
 
         ' CheckBox1 is unchecked before TextBox3 is filled. CheckedChanged is raised synchronously
         ' when the value actually changes, and the Else branch of CheckBox1_CheckedChanged empties
-        ' TextBox3. If that handler is attached, writing the list first would get it wiped.
+        ' TextBox3, so a list written first would get wiped.
         CheckBox1.Checked = False
 
         TabControl1.Visible = False
@@ -317,7 +317,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
             Button1.ForeColor = Color.Black
             Button3.ForeColor = Color.Black

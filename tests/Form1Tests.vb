@@ -111,4 +111,43 @@ Public Class Form1Tests
         AssertSize(10)
         Assert.All(sizes, Sub(i) Assert.True(i.Available))
     End Sub
+
+    <Fact>
+    Public Sub CheckingSearchShowsTheSearchView()
+        form.Button1.PerformClick()
+        form.CheckBox1.Checked = True
+        Assert.Empty(RedButtons())
+        Assert.True(form.TextBox4.Visible And form.Label1.Visible And form.TextBox3.Visible)
+        Assert.False(form.TabControl1.Visible)
+        Assert.Equal(New Rectangle(206, 125, 530, 293), form.TextBox3.Bounds)
+        Assert.Equal("★無法使用任意字搜尋★", form.TextBox3.Lines(0))
+    End Sub
+
+    <Fact>
+    Public Sub UncheckingSearchRestoresTextBox3AndEmptiesBoth()
+        form.CheckBox1.Checked = True
+        form.TextBox4.Text = "赤"
+        form.CheckBox1.Checked = False
+        Assert.False(form.TextBox4.Visible Or form.Label1.Visible)
+        Assert.Equal(New Rectangle(206, 34, 530, 384), form.TextBox3.Bounds)
+        Assert.Equal("", form.TextBox3.Text)
+        Assert.Equal("", form.TextBox4.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CategoryLeavesSearchModeAndFillsTheTabs()
+        form.CheckBox1.Checked = True
+        form.Button1.PerformClick()
+        Assert.False(form.CheckBox1.Checked Or form.TextBox4.Visible Or form.Label1.Visible Or form.TextBox3.Visible)
+        Assert.True(form.TabControl1.Visible)
+        Assert.StartsWith("40 賢者法帽", form.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub HighestValuesKeepsItsListWhenLeavingSearchMode()
+        form.CheckBox1.Checked = True
+        form.ToolStripButton1.PerformClick()
+        Assert.False(form.CheckBox1.Checked)
+        Assert.Equal("～～～～～～☆【ATK】☆～～～～～～", form.TextBox3.Lines(0))
+    End Sub
 End Class
