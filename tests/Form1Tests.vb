@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Each test opens Form1 as the program does (New, then Show) and works it through its own controls.
 Public Class Form1Tests
     Implements IDisposable
