@@ -270,9 +270,12 @@ Partial Public Class Form1
         Button27.ForeColor = Color.Black
         Button29.ForeColor = Color.Black
         Button30.ForeColor = Color.Black
+        Button33.ForeColor = Color.Red
 
         ' The log replaces the tab view, so TabControl1 is hidden before TextBox3 is shown in the
         ' same place.
+        TextBox4.Visible = False
+        CheckBox1.Checked = False
         TabControl1.Visible = False
         TextBox3.Visible = True
         ' The first assignment uses =, which clears any element table Button29_Click left in the

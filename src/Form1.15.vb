@@ -91,7 +91,7 @@ Partial Public Class Form1
 
         TextBox3.Text = TextBox3.Text & "《飾》" & vbCrLf
         TextBox3.Text = TextBox3.Text & "60 邪鬼戒指 ATK+40 DEF-10 鑽" & vbCrLf
-        TextBox3.Text = TextBox3.Text & "64 王者之戒 ATK+ SPD+  （數值隨機）" & vbCrLf
+        TextBox3.Text = TextBox3.Text & "64 法王之戒 ATK+ SPD+  （數值隨機）" & vbCrLf
         TextBox3.Text = TextBox3.Text & "※ 副本 -  亞歷山大帝 獎勵" & vbCrLf & vbCrLf
 
 
@@ -284,7 +284,7 @@ Partial Public Class Form1
         TextBox3.Text = TextBox3.Text & "74 天藍皮靴 MaxSp+100 DEF+27 尼" & vbCrLf & vbCrLf
 
         TextBox3.Text = TextBox3.Text & "《飾》" & vbCrLf
-        TextBox3.Text = TextBox3.Text & "78 精神徽章 MaxSp+90 MATK+30 鐵" & vbCrLf & vbCrLf
+        TextBox3.Text = TextBox3.Text & "78 精神勳章 MaxSp+90 MATK+30 鐵" & vbCrLf & vbCrLf
 
         TextBox3.Text = TextBox3.Text & "～～～～～～☆【抗封印】☆～～～～～～" & vbCrLf
 
