@@ -11,17 +11,12 @@ Partial Public Class Form1
 
     End Sub
 
-#Region "Links"
-
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
-        ' Asc(Chr(16)) evaluates to the Integer 16, which is converted to the text "16" and
-        ' matches the point size set below.
-        Label2.Text = Asc(Chr(16))
+        Label2.Text = 16
         ' All three boxes take TextBox1's font family, so after this they share one family at size
         ' 16.
         ToolStripMenuItem7.Visible = True : ToolStripMenuItem9.Visible = True : ToolStripMenuItem3.Visible = False : TextBox1.Font = New Font(TextBox1.Font.FontFamily, 16) : TextBox2.Font = New Font(TextBox1.Font.FontFamily, 16) : TextBox3.Font = New Font(TextBox1.Font.FontFamily, 16)
     End Sub
-#End Region
 
     'Form 覆寫 Dispose 以清除元件清單。
     <System.Diagnostics.DebuggerNonUserCode()> _
